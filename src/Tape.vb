@@ -3,7 +3,7 @@ Public Class Tape
     Private topmdist, leftmdist As Integer
     Private WidthMoving As Boolean
     Private origwidth As Integer
-    Private HeightMoving As Integer
+    Private HeightMoving As Boolean
 
     Private Sub Tape_Load(sender As Object, e As EventArgs) Handles Me.Load
         HeightPanel.Top = Me.Height - HeightPanel.Height - 3
@@ -81,7 +81,7 @@ Public Class Tape
     End Sub
 
     Private Sub HeightPanel_MouseDown(sender As Object, e As MouseEventArgs) Handles HeightPanel.MouseDown
-        HeightMoving = -1
+        HeightMoving = True
         topmdist = Windows.Forms.Control.MousePosition.Y - Me.Top
     End Sub
 
@@ -94,8 +94,7 @@ Public Class Tape
     End Sub
 
     Private Sub HeightPanel_MouseMove(sender As Object, e As MouseEventArgs) Handles HeightPanel.MouseMove
-        ' A value of -1 marks a height drag in progress, and MouseUp resets it to 0.
-        If HeightMoving = -1 Then
+        If HeightMoving = True Then
             Me.Height = Windows.Forms.Control.MousePosition.Y - Me.Top
             ' The handle is kept 3 pixels above the bottom edge after every height change, as in
             ' Load.
@@ -104,7 +103,7 @@ Public Class Tape
     End Sub
 
     Private Sub HeightPanel_MouseUp(sender As Object, e As MouseEventArgs) Handles HeightPanel.MouseUp
-        HeightMoving = 0
+        HeightMoving = False
     End Sub
 
     Private Sub Tape_Move(sender As Object, e As EventArgs) Handles Me.Move
